@@ -42,7 +42,8 @@ Public Class Form1
     End Sub
 
     Private Sub lblWin_Click(sender As Object, e As EventArgs) Handles lblWin.Click
-        Dim verystupidfunny = Process.Start("https://www.youtube.com/watch?v=dQw4w9WgXcQ")
+        Using verystupidfunny = Process.Start("https://www.youtube.com/watch?v=dQw4w9WgXcQ")
+        End Using
     End Sub
 
     Private Sub checkWin()
@@ -61,6 +62,10 @@ Public Class Form1
             intWinCounter += 1
             lblWinNum.Text = intWinCounter
         End If
+    End Sub
+
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Randomize()
     End Sub
 
     Private Sub ComputerChoice()

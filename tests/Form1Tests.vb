@@ -40,6 +40,27 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub EachStartPlaysANewSequence()
+        Dim sequences As New List(Of String)
+        For start = 1 To 2
+            ' Rnd(-1) sets the generator to one fixed state, as every new process begins in one.
+            Rnd(-1)
+            Using form As New Form1()
+                form.Show()
+                Dim sequence = ""
+                For round = 1 To 20
+                    Click(form, "pbRock")
+                    sequence &= Pick(form, "pbComputer").Tag
+                    Click(form, "btnPlayagain")
+                Next
+                sequences.Add(sequence)
+            End Using
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.NotEqual(sequences(0), sequences(1))
+    End Sub
+
+    <Fact>
     Public Sub ASecondPickBeforePlayAgainIsRefused()
         Using form As New Form1()
             Click(form, "pbRock")
