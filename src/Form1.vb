@@ -42,7 +42,7 @@ Public Class Form1
     End Sub
 
     Private Sub lblWin_Click(sender As Object, e As EventArgs) Handles lblWin.Click
-        Using verystupidfunny = Process.Start("https://www.youtube.com/watch?v=dQw4w9WgXcQ")
+        Using browser = Process.Start("https://www.youtube.com/watch?v=dQw4w9WgXcQ")
         End Using
     End Sub
 
